@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents StopIdleTab_Cancel_Button As Button
+    Friend WithEvents StopIdleTab_Start_Button As Button
+    Friend WithEvents Label13 As Label
+    Friend WithEvents Main_Menu_StopIdle_Label As Label
+    Friend WithEvents Main_Menu_RemotePower_Label As Label
+    Friend WithEvents Main_Menu_PowerLogs_Label As Label
+    Friend WithEvents PowerLogsTab_Log_Report_RichTextBox As RichTextBox
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Main_Menu_PowerStats_Label As Label
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents Label18 As Label
+    Friend WithEvents PowerStatsTab_BatteryCapacity_Label As Label
+    Friend WithEvents PowerStatsTab_BatteryVoltage_Label As Label
+    Friend WithEvents PowerStatsTab_PowerOnline_Label As Label
+    Friend WithEvents PowerStatsTab_BatteryRemaining_Label As Label
+    Friend WithEvents PowerStatsTab_BatteryStatus_Label As Label
+    Friend WithEvents PowerStatsTab_CurrentPowerPlanGuid_Label As Label
+    Friend WithEvents PowerStatsTab_CurrentPowerPlan_Label As Label
+    Friend WithEvents Label19 As Label
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents PowerStatsTab_SystemUptime_Label As Label
+    Friend WithEvents Label20 As Label
+    Friend WithEvents PowerStatsTab_BootTime_Label As Label
+    Friend WithEvents System_Tray_ContextMenu As ContextMenuStrip
+    Friend WithEvents System_Tray_ContextMenu_PowerOptions As ToolStripMenuItem
+    Friend WithEvents System_Tray_ContextMenu_Shutdown As ToolStripMenuItem
+    Friend WithEvents System_Tray_ContextMenu_Restart As ToolStripMenuItem
+    Friend WithEvents System_Tray_ContextMenu_Signout As ToolStripMenuItem
+    Friend WithEvents System_Tray_ContextMenu_Sleep As ToolStripMenuItem
+    Friend WithEvents System_Tray_ContextMenu_Hibernate As ToolStripMenuItem
+    Friend WithEvents System_Tray_ContextMenu_ChangePowerPlan As ToolStripMenuItem
+    Friend WithEvents System_Tray_ContextMenu_Plan_Balanced As ToolStripMenuItem
+    Friend WithEvents System_Tray_ContextMenu_Plan_HighPerformance As ToolStripMenuItem
+    Friend WithEvents System_Tray_ContextMenu_Plan_PowerSaver As ToolStripMenuItem
+    Friend WithEvents System_Tray_ContextMenu_TurnOffDisplay As ToolStripMenuItem
+    Friend WithEvents System_Tray_ContextMenu_TurnOnScreenSaver As ToolStripMenuItem
+    Friend WithEvents System_Tray_ContextMenu_DontSleep As ToolStripMenuItem
+    Friend WithEvents System_Tray_ContextMenu_Widgets As ToolStripMenuItem
+    Friend WithEvents System_Tray_ContextMenu_PowerStatsWidget As ToolStripMenuItem
+    Friend WithEvents System_Tray_ContextMenu_PowerWidget As ToolStripMenuItem
+    Friend WithEvents PowerStatsTab_TabControl_Panel As Panel
+    Friend WithEvents PowerStatsTab_TabControl As TabControl
+    Friend WithEvents TabPage8 As TabPage
+    Friend WithEvents TabPage9 As TabPage
+    Friend WithEvents Label25 As Label
+    Friend WithEvents RemotePowerTab_Start_Button As Button
+    Friend WithEvents RemotePowerTab_Cancel_Button As Button
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label22 As Label
+End Class
