@@ -52,6 +52,9 @@ Partial Public Class Form1
     Private Shared Function SetThreadExecutionState(ByVal esFlags As EXECUTION_STATE) As EXECUTION_STATE
     End Function
 
+    Dim AutoPower_Task As String = ""
+    Dim AutoPower_Seconds_Left As Integer
+
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         UPA_Version_Label.Text = "Version: " & My.Application.Info.Version.ToString()
         Timer1.Start()
@@ -118,5 +121,82 @@ Partial Public Class Form1
     Private Sub Main_Title_Bar_Panel_Close_Label_Click(sender As Object, e As EventArgs) Handles Main_Title_Bar_Panel_Close_Label.Click, System_Tray_ContextMenu_Close.Click
         NotifyIcon1.Dispose()
         End
+    End Sub
+
+    '---------- Power tasks: AutoPower, the tray's Power Options and Remote Power ----------
+
+    Friend Sub Run_Power_Task(ByVal task As String)
+        Select Case task.ToLower()
+            Case "shutdown" : Process.Start("shutdown.exe", "/s /t 0")
+            Case "restart" : Process.Start("shutdown.exe", "/r /t 0")
+            Case "sign out" : Process.Start("shutdown.exe", "/l")
+            Case "sleep" : Process.Start("rundll32.exe", "powrprof.dll,SetSuspendState 0,1,0")
+            Case "hibernate" : Process.Start("shutdown.exe", "/h")
+        End Select
+    End Sub
+
+    Private Sub System_Tray_ContextMenu_PowerOptions_Click(sender As Object, e As EventArgs) Handles System_Tray_ContextMenu_Shutdown.Click, System_Tray_ContextMenu_Restart.Click, System_Tray_ContextMenu_Signout.Click, System_Tray_ContextMenu_Sleep.Click, System_Tray_ContextMenu_Hibernate.Click
+        Run_Power_Task(CType(sender, ToolStripItem).Text)
+    End Sub
+
+    Private Sub AutoPowerTab_Start_Button_Click(sender As Object, e As EventArgs) Handles AutoPowerTab_Start_Button.Click
+        Dim seconds = CInt(Hours_NumericUpDown.Value * 3600 + Mins_NumericUpDown.Value * 60)
+        If seconds = 0 Then
+            MsgBox("Please choose in how many hours and mins the task should be performed.")
+            Exit Sub
+        End If
+        For Each task In {AutoPowerTab_Shutdown_RadioButton, AutoPowerTab_Restart_RadioButton, AutoPowerTab_SignOut_RadioButton, AutoPowerTab_Sleep_RadioButton, AutoPowerTab_Hibernate_RadioButton}
+            If task.Checked Then AutoPower_Task = task.Text
+        Next
+        AutoPower_Seconds_Left = seconds
+        AutoPowerTab_Task_Perform_Time_Label.Text = "System will " & AutoPower_Task & " task at: " & DateTime.Now.AddSeconds(seconds).ToString("hh:mm tt")
+        AutoPowerTab_Countdown_Label.Text = TimeSpan.FromSeconds(seconds).ToString()
+        AutoPowerTab_Countdown_Label.Visible = True
+        Countdown_Timer.Start()
+    End Sub
+
+    Private Sub AutoPowerTab_Cancel_Button_Click(sender As Object, e As EventArgs) Handles AutoPowerTab_Cancel_Button.Click
+        AutoPower_Task = ""
+        AutoPowerTab_Task_Perform_Time_Label.Text = "No Power Task Set"
+        AutoPowerTab_Countdown_Label.Visible = False
+    End Sub
+
+    Private Sub Countdown_Timer_Tick(sender As Object, e As EventArgs) Handles Countdown_Timer.Tick
+        If AutoPower_Task <> "" Then
+            AutoPower_Seconds_Left -= 1
+            AutoPowerTab_Countdown_Label.Text = TimeSpan.FromSeconds(AutoPower_Seconds_Left).ToString()
+            If AutoPower_Seconds_Left <= 0 Then
+                Dim task = AutoPower_Task
+                AutoPowerTab_Cancel_Button_Click(sender, e)
+                Run_Power_Task(task)
+            End If
+        End If
+        If AutoPower_Task = "" Then Countdown_Timer.Stop()
+    End Sub
+
+    Private Sub RemotePowerTab_Start_Button_Click(sender As Object, e As EventArgs) Handles RemotePowerTab_Start_Button.Click
+        If RemotePowerTab_RemotePCName_TextBox.Text.Trim() = "" Then
+            MsgBox("Please enter the name or IP of the computer that you would like to perform the power task on.")
+            Exit Sub
+        End If
+        Dim task = If(RemotePowerTab_Restart_RadioButton.Checked, "/r", "/s")
+        Dim seconds = RemotePowerTab_Hours_NumericUpDown.Value * 3600 + RemotePowerTab_Mins_NumericUpDown.Value * 60
+        Remote_Shutdown(task & " /m \\" & RemotePowerTab_RemotePCName_TextBox.Text.Trim() & " /t " & seconds, If(task = "/r", "Restart", "Shutdown") & " sent to ")
+    End Sub
+
+    Private Sub RemotePowerTab_Cancel_Button_Click(sender As Object, e As EventArgs) Handles RemotePowerTab_Cancel_Button.Click
+        Remote_Shutdown("/a /m \\" & RemotePowerTab_RemotePCName_TextBox.Text.Trim(), "Power task cancelled on ")
+    End Sub
+
+    Private Sub Remote_Shutdown(ByVal arguments As String, ByVal sent As String)
+        Dim shutdown = Process.Start(New ProcessStartInfo("shutdown.exe", arguments) With {.UseShellExecute = False, .CreateNoWindow = True, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        Dim output = shutdown.StandardOutput.ReadToEnd() & shutdown.StandardError.ReadToEnd()
+        shutdown.WaitForExit()
+        If shutdown.ExitCode = 0 Then
+            RemotePowerTab_Status_Label.Text = sent & RemotePowerTab_RemotePCName_TextBox.Text.Trim()
+        Else
+            RemotePowerTab_Status_Label.Text = "Error: " & output.Trim()
+        End If
+        RemotePowerTab_Status_Label.Visible = True
     End Sub
 End Class
