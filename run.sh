@@ -10,6 +10,7 @@ gcc -shared -fPIC -o build/libuser32.so stubs/win32.c
 export PATH="$root/stubs/bin:$PATH"
 export LD_LIBRARY_PATH="$root/build${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}"
 export MONO_IOMAP=all MONO_EVENTLOG_TYPE="local:$root/stubs/eventlog"
+export windir=/usr
 export UPA_STUB_LOG="${UPA_STUB_LOG:-$root/build/stub.log}"
 pids=()
 trap 'kill "${pids[@]}" 2>/dev/null || true' EXIT

@@ -55,8 +55,16 @@ Partial Public Class Form1
     Dim AutoPower_Task As String = ""
     Dim AutoPower_Seconds_Left As Integer
 
+    Dim Terminator_Process As String = ""
+    Dim Terminator_Seconds_Left As Integer
+    Dim Downloads_Bytes_Received As Long
+    Dim Downloads_Downloading As Boolean
+    Const Downloads_Threshold As Long = 100 * 1024 'bytes a second
+    Dim Downloads_Programs As New Dictionary(Of String, String) From {{"Edge", "msedge"}, {"Firefox", "firefox"}, {"Chrome", "chrome"}, {"Brave", "brave"}, {"Steam", "steam"}, {"Epic Games Launcher", "EpicGamesLauncher"}, {"EA App", "EADesktop"}}
+
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         UPA_Version_Label.Text = "Version: " & My.Application.Info.Version.ToString()
+        Load_Processes()
         Timer1.Start()
         Updates_Timer.Start()
     End Sub
@@ -69,6 +77,7 @@ Partial Public Class Form1
 
     Private Sub Main_Menu_Terminator_Label_Click(sender As Object, e As EventArgs) Handles Main_Menu_Terminator_Label.Click
         Main_TabControl.SelectedTab = TabPage2
+        Load_Processes()
     End Sub
 
     Private Sub Main_Menu_DownloadsPower_Label_Click(sender As Object, e As EventArgs) Handles Main_Menu_DownloadsPower_Label.Click
@@ -171,7 +180,21 @@ Partial Public Class Form1
                 Run_Power_Task(task)
             End If
         End If
-        If AutoPower_Task = "" Then Countdown_Timer.Stop()
+        If Terminator_Process <> "" Then
+            Terminator_Seconds_Left -= 1
+            If Terminator_Seconds_Left <= 0 Then
+                Try
+                    For Each running In Process.GetProcessesByName(Terminator_Process)
+                        running.Kill()
+                    Next
+                    SoftwarePowerTab_Task_Perform_Time_Label.Text = Terminator_Process & " was terminated at: " & DateTime.Now.ToString("hh:mm tt")
+                Catch ex As Exception
+                    SoftwarePowerTab_Task_Perform_Time_Label.Text = Terminator_Process & " could not be terminated: " & ex.Message
+                End Try
+                Terminator_Process = ""
+            End If
+        End If
+        If AutoPower_Task = "" And Terminator_Process = "" Then Countdown_Timer.Stop()
     End Sub
 
     Private Sub RemotePowerTab_Start_Button_Click(sender As Object, e As EventArgs) Handles RemotePowerTab_Start_Button.Click
@@ -198,5 +221,82 @@ Partial Public Class Form1
             RemotePowerTab_Status_Label.Text = "Error: " & output.Trim()
         End If
         RemotePowerTab_Status_Label.Visible = True
+    End Sub
+
+    '---------- Terminator and Downloads Monitor ----------
+
+    Private Sub Load_Processes() Handles SoftwarePowerTab_Hide_Processes_CheckBox.CheckedChanged
+        SoftwarePowerTab_Processes_ListBox1.Items.Clear()
+        SoftwarePowerTab_Processes_ListBox1.Items.AddRange((From running In Process.GetProcesses()
+                                                            Where Not (SoftwarePowerTab_Hide_Processes_CheckBox.Checked AndAlso Is_Windows_Process(running))
+                                                            Select Name = running.ProcessName Distinct Order By Name).ToArray())
+    End Sub
+
+    'A Windows process is one that runs from the Windows folder, or whose file Windows will not show UPA.
+    Private Function Is_Windows_Process(ByVal running As Process) As Boolean
+        Try
+            Return running.MainModule.FileName.StartsWith(Environment.GetEnvironmentVariable("windir"), StringComparison.OrdinalIgnoreCase)
+        Catch ex As Exception
+            Return True
+        End Try
+    End Function
+
+    Private Sub SoftwarePowerTab_Start_Button_Click(sender As Object, e As EventArgs) Handles SoftwarePowerTab_Start_Button.Click
+        Dim seconds = CInt(SoftwarePowerTab_Hours_NumericUpDown.Value * 3600 + SoftwarePowerTab_Mins_NumericUpDown.Value * 60)
+        If SoftwarePowerTab_Processes_ListBox1.SelectedItem Is Nothing Then
+            MsgBox("Please choose the process that you would like to terminate from the list.")
+            Exit Sub
+        ElseIf seconds = 0 Then
+            MsgBox("Please choose in how many hours and mins the process should be terminated.")
+            Exit Sub
+        End If
+        Terminator_Process = SoftwarePowerTab_Processes_ListBox1.SelectedItem.ToString()
+        Terminator_Seconds_Left = seconds
+        SoftwarePowerTab_Process_Name_Label.Text = Terminator_Process
+        SoftwarePowerTab_Task_Perform_Time_Label.Text = Terminator_Process & " will be terminated at: " & DateTime.Now.AddSeconds(seconds).ToString("hh:mm tt")
+        SoftwarePowerTab_Task_Perform_Time_Label.Visible = True
+        Countdown_Timer.Start()
+    End Sub
+
+    Private Sub SoftwarePowerTab_Cancel_Button_Click(sender As Object, e As EventArgs) Handles SoftwarePowerTab_Cancel_Button.Click
+        Terminator_Process = ""
+        SoftwarePowerTab_Process_Name_Label.Text = "Unknown"
+        SoftwarePowerTab_Task_Perform_Time_Label.Visible = False
+    End Sub
+
+    Private Function Bytes_Received() As Long
+        Return Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces().Sum(Function(network) network.GetIPv4Statistics().BytesReceived)
+    End Function
+
+    Private Sub DownloadsPowerTab_Start_Button_Click(sender As Object, e As EventArgs) Handles DownloadsPowerTab_Start_Button.Click
+        If DownloadsPowerTab_Processes_CheckedListBox1.CheckedItems.Count = 0 Then
+            MsgBox("Please tick the program(s) that you would like to monitor.")
+            Exit Sub
+        End If
+        Downloads_Bytes_Received = Bytes_Received()
+        Downloads_Downloading = False
+        DownloadsPowerTab_Status_Label.Text = "Monitoring On"
+        DownloadsPowerTab_Timer.Start()
+    End Sub
+
+    Private Sub DownloadsPowerTab_Cancel_Button_Click(sender As Object, e As EventArgs) Handles DownloadsPowerTab_Cancel_Button.Click
+        DownloadsPowerTab_Timer.Stop()
+        DownloadsPowerTab_Status_Label.Text = "Monitoring Off"
+    End Sub
+
+    'The downloads are finished when no monitored program runs any more, or when one has been downloading and the rate falls under the threshold.
+    Private Sub DownloadsPowerTab_Timer_Tick(sender As Object, e As EventArgs) Handles DownloadsPowerTab_Timer.Tick
+        Dim received = Bytes_Received()
+        Dim rate = (received - Downloads_Bytes_Received) * 1000 \ DownloadsPowerTab_Timer.Interval
+        Downloads_Bytes_Received = received
+        Dim running = (From program In DownloadsPowerTab_Processes_CheckedListBox1.CheckedItems.Cast(Of String)()
+                       Where Process.GetProcessesByName(Downloads_Programs(program)).Length > 0).ToArray()
+        DownloadsPowerTab_Processes_Monitor_RichTextBox.AppendText(DateTime.Now.ToString("HH:mm:ss") & "  Running: " & If(running.Length = 0, "none", String.Join(", ", running)) & "  Download rate: " & rate \ 1024 & " KB/s" & vbLf)
+        If running.Length > 0 And rate > Downloads_Threshold Then
+            Downloads_Downloading = True
+        ElseIf running.Length = 0 Or Downloads_Downloading Then
+            DownloadsPowerTab_Cancel_Button_Click(sender, e)
+            Run_Power_Task("Shutdown")
+        End If
     End Sub
 End Class
