@@ -52,6 +52,14 @@ Partial Public Class Form1
     Private Shared Function SetThreadExecutionState(ByVal esFlags As EXECUTION_STATE) As EXECUTION_STATE
     End Function
 
+    <DllImport("user32.dll")>
+    Private Shared Function SendMessage(ByVal hWnd As IntPtr, ByVal Msg As UInteger, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As IntPtr
+    End Function
+
+    <DllImport("user32.dll")>
+    Private Shared Sub keybd_event(ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As UInteger, ByVal dwExtraInfo As UIntPtr)
+    End Sub
+
     Dim AutoPower_Task As String = ""
     Dim AutoPower_Seconds_Left As Integer
 
@@ -298,5 +306,61 @@ Partial Public Class Form1
             DownloadsPowerTab_Cancel_Button_Click(sender, e)
             Run_Power_Task("Shutdown")
         End If
+    End Sub
+
+    '---------- Do Not Sleep, display, screen saver, Explorer and graphics driver ----------
+
+    Private Sub Set_Dont_Sleep(ByVal keepAwake As Boolean)
+        If keepAwake Then
+            SetThreadExecutionState(EXECUTION_STATE.ES_CONTINUOUS Or EXECUTION_STATE.ES_SYSTEM_REQUIRED Or EXECUTION_STATE.ES_DISPLAY_REQUIRED)
+            StopIdleTab_Status_Label.Text = "PC Don't Sleep Currently On"
+        Else
+            SetThreadExecutionState(EXECUTION_STATE.ES_CONTINUOUS)
+            StopIdleTab_Status_Label.Text = "PC Don't Sleep Currently Off"
+        End If
+        System_Tray_ContextMenu_DontSleep.Checked = keepAwake
+    End Sub
+
+    Private Sub StopIdleTab_Start_Button_Click(sender As Object, e As EventArgs) Handles StopIdleTab_Start_Button.Click
+        Set_Dont_Sleep(True)
+    End Sub
+
+    Private Sub StopIdleTab_Cancel_Button_Click(sender As Object, e As EventArgs) Handles StopIdleTab_Cancel_Button.Click
+        Set_Dont_Sleep(False)
+    End Sub
+
+    Private Sub System_Tray_ContextMenu_DontSleep_Click(sender As Object, e As EventArgs) Handles System_Tray_ContextMenu_DontSleep.Click
+        Set_Dont_Sleep(Not System_Tray_ContextMenu_DontSleep.Checked)
+    End Sub
+
+    Const HWND_BROADCAST As Integer = &HFFFF
+    Const WM_SYSCOMMAND As UInteger = &H112
+    Const SC_MONITORPOWER As Integer = &HF170
+    Const SC_SCREENSAVE As Integer = &HF140
+
+    Private Sub System_Tray_ContextMenu_TurnOffDisplay_Click(sender As Object, e As EventArgs) Handles System_Tray_ContextMenu_TurnOffDisplay.Click
+        SendMessage(New IntPtr(HWND_BROADCAST), WM_SYSCOMMAND, New IntPtr(SC_MONITORPOWER), New IntPtr(2))
+    End Sub
+
+    Private Sub System_Tray_ContextMenu_TurnOnScreenSaver_Click(sender As Object, e As EventArgs) Handles System_Tray_ContextMenu_TurnOnScreenSaver.Click
+        SendMessage(New IntPtr(HWND_BROADCAST), WM_SYSCOMMAND, New IntPtr(SC_SCREENSAVE), IntPtr.Zero)
+    End Sub
+
+    Private Sub System_Tray_ContextMenu_RestartWindowsExplorer_Click(sender As Object, e As EventArgs) Handles System_Tray_ContextMenu_RestartWindowsExplorer.Click
+        For Each explorer In Process.GetProcessesByName("explorer")
+            explorer.Kill()
+        Next
+        Process.Start("explorer.exe")
+    End Sub
+
+    'Win+Ctrl+Shift+B restarts the graphics driver.
+    Private Sub System_Tray_ContextMenu_RestartGPU_Click(sender As Object, e As EventArgs) Handles System_Tray_ContextMenu_RestartGPU.Click
+        Dim keys As Byte() = {&H5B, &H11, &H10, &H42}
+        For Each key In keys
+            keybd_event(key, 0, 0, UIntPtr.Zero)
+        Next
+        For Each key In keys.Reverse()
+            keybd_event(key, 0, 2, UIntPtr.Zero)
+        Next
     End Sub
 End Class
