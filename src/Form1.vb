@@ -60,6 +60,28 @@ Partial Public Class Form1
     Private Shared Sub keybd_event(ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As UInteger, ByVal dwExtraInfo As UIntPtr)
     End Sub
 
+    <StructLayout(LayoutKind.Sequential)>
+    Friend Structure SYSTEM_POWER_STATUS
+        Public ACLineStatus As Byte
+        Public BatteryFlag As Byte
+        Public BatteryLifePercent As Byte
+        Public SystemStatusFlag As Byte
+        Public BatteryLifeTime As Integer
+        Public BatteryFullLifeTime As Integer
+    End Structure
+
+    <DllImport("kernel32.dll")>
+    Private Shared Function GetSystemPowerStatus(ByRef lpSystemPowerStatus As SYSTEM_POWER_STATUS) As Boolean
+    End Function
+
+    Friend Shared Function Power_Status() As SYSTEM_POWER_STATUS
+        Dim status As SYSTEM_POWER_STATUS
+        GetSystemPowerStatus(status)
+        Return status
+    End Function
+
+    Dim Power_Plans As New Dictionary(Of String, String) From {{"Balanced", "381b4222-f694-41f0-9685-ff5bb260df2e"}, {"High Performance", "8c5e7fda-e8bf-4a96-9a85-a6e23a8c635c"}, {"Power Saver", "a1841308-3541-4fab-bc81-f71556f20b4a"}}
+    Dim Battery_Percent As Integer
     Dim AutoPower_Task As String = ""
     Dim AutoPower_Seconds_Left As Integer
 
@@ -102,6 +124,7 @@ Partial Public Class Form1
 
     Private Sub Main_Menu_PowerPlanChanger_Label_Click(sender As Object, e As EventArgs) Handles Main_Menu_PowerPlanChanger_Label.Click
         Main_TabControl.SelectedTab = TabPage6
+        Show_Current_Power_Plan()
     End Sub
 
     Private Sub Main_Menu_PowerStats_Label_Click(sender As Object, e As EventArgs) Handles Main_Menu_PowerStats_Label.Click
@@ -362,5 +385,68 @@ Partial Public Class Form1
         For Each key In keys.Reverse()
             keybd_event(key, 0, 2, UIntPtr.Zero)
         Next
+    End Sub
+
+    '---------- Power plans ----------
+
+    'Returns the GUID and the name of the active power plan.
+    Friend Function Current_Power_Plan() As String()
+        Dim powercfg = Process.Start(New ProcessStartInfo("powercfg.exe", "/getactivescheme") With {.UseShellExecute = False, .CreateNoWindow = True, .RedirectStandardOutput = True})
+        Dim plan = System.Text.RegularExpressions.Regex.Match(powercfg.StandardOutput.ReadToEnd(), "GUID: (\S+)\s+\((.*)\)")
+        powercfg.WaitForExit()
+        Return {plan.Groups(1).Value, plan.Groups(2).Value}
+    End Function
+
+    Private Sub Show_Current_Power_Plan()
+        ChangePowerPlanTab_Current_Power_Plan_Label.Text = "Current Power Plan: " & Current_Power_Plan()(1)
+    End Sub
+
+    Private Sub Set_Power_Plan(ByVal plan As String)
+        If Current_Power_Plan()(0) <> Power_Plans(plan) Then
+            Process.Start(New ProcessStartInfo("powercfg.exe", "/setactive " & Power_Plans(plan)) With {.UseShellExecute = False, .CreateNoWindow = True}).WaitForExit()
+        End If
+        Show_Current_Power_Plan()
+    End Sub
+
+    Private Sub System_Tray_ContextMenu_Plan_Click(sender As Object, e As EventArgs) Handles System_Tray_ContextMenu_Plan_Balanced.Click, System_Tray_ContextMenu_Plan_HighPerformance.Click, System_Tray_ContextMenu_Plan_PowerSaver.Click
+        Set_Power_Plan(CType(sender, ToolStripItem).Text)
+    End Sub
+
+    Private Sub ChangePowerPlanTab_Processes_Add_Button_Click(sender As Object, e As EventArgs) Handles ChangePowerPlanTab_Processes_Add_Button.Click
+        If ChangePowerPlanTab_Processes_TextBox1.Text.Trim() = "" Then
+            MsgBox("Please type the name of the process that you would like to add.")
+            Exit Sub
+        End If
+        ChangePowerPlanTab_Processes_ListBox1.Items.Add(ChangePowerPlanTab_Processes_TextBox1.Text.Trim())
+        ChangePowerPlanTab_Processes_TextBox1.Clear()
+    End Sub
+
+    Private Sub ChangePowerPlanTab_Processes_Remove_Button_Click(sender As Object, e As EventArgs) Handles ChangePowerPlanTab_Processes_Remove_Button.Click
+        ChangePowerPlanTab_Processes_ListBox1.Items.Remove(ChangePowerPlanTab_Processes_ListBox1.SelectedItem)
+    End Sub
+
+    Private Sub ChangePowerPlanTab_Apply_Button_Click(sender As Object, e As EventArgs) Handles ChangePowerPlanTab_Apply_Button.Click
+        If Not Integer.TryParse(ChangePowerPlanTab_Battery_Percent_TextBox.Text, Battery_Percent) OrElse Battery_Percent < 1 OrElse Battery_Percent > 100 Then
+            MsgBox("Please enter a battery percent from 1 to 100.")
+            Exit Sub
+        ElseIf (ChangePowerPlanTab_Enable_CheckBox1.Checked AndAlso Not Power_Plans.ContainsKey(ChangePowerPlanTab_Processes_Power_Plan_ComboBox.Text)) OrElse
+               (ChangePowerPlanTab_Enable_CheckBox2.Checked AndAlso Not Power_Plans.ContainsKey(ChangePowerPlanTab_Power_Plan_ComboBox.Text)) Then
+            MsgBox("Please choose the power plan to change to.")
+            Exit Sub
+        End If
+        ChangePowerPlanTab_Timer.Enabled = ChangePowerPlanTab_Enable_CheckBox1.Checked Or ChangePowerPlanTab_Enable_CheckBox2.Checked
+    End Sub
+
+    'When both rules apply, the battery's plan wins.
+    Private Sub ChangePowerPlanTab_Timer_Tick(sender As Object, e As EventArgs) Handles ChangePowerPlanTab_Timer.Tick
+        Dim plan As String = Nothing
+        If ChangePowerPlanTab_Enable_CheckBox1.Checked AndAlso ChangePowerPlanTab_Processes_ListBox1.Items.Cast(Of String)().Any(Function(name) Process.GetProcessesByName(name).Length > 0) Then
+            plan = ChangePowerPlanTab_Processes_Power_Plan_ComboBox.Text
+        End If
+        Dim battery = Power_Status()
+        If ChangePowerPlanTab_Enable_CheckBox2.Checked AndAlso battery.BatteryFlag <> 128 AndAlso battery.BatteryLifePercent < Battery_Percent Then
+            plan = ChangePowerPlanTab_Power_Plan_ComboBox.Text
+        End If
+        If plan IsNot Nothing Then Set_Power_Plan(plan)
     End Sub
 End Class
