@@ -129,14 +129,17 @@ Partial Public Class Form1
 
     Private Sub Main_Menu_PowerStats_Label_Click(sender As Object, e As EventArgs) Handles Main_Menu_PowerStats_Label.Click
         Main_TabControl.SelectedTab = TabPage7
+        Load_Power_Stats()
     End Sub
 
     Private Sub PowerStatsTab_NerdStatsMenu_Label_Click(sender As Object, e As EventArgs) Handles PowerStatsTab_NerdStatsMenu_Label.Click
         PowerStatsTab_TabControl.SelectedTab = TabPage8
+        Load_Power_Stats()
     End Sub
 
     Private Sub Main_Menu_PowerLogs_Label_Click(sender As Object, e As EventArgs) Handles Main_Menu_PowerLogs_Label.Click
         PowerStatsTab_TabControl.SelectedTab = TabPage9
+        Load_Power_Logs()
     End Sub
 
     Private Sub Main_Title_Bar_Settings_PictureBox_Click(sender As Object, e As EventArgs) Handles Main_Title_Bar_Settings_PictureBox.Click
@@ -448,5 +451,59 @@ Partial Public Class Form1
             plan = ChangePowerPlanTab_Power_Plan_ComboBox.Text
         End If
         If plan IsNot Nothing Then Set_Power_Plan(plan)
+    End Sub
+
+    '---------- Power Stats, Power Logs and widgets ----------
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        If Main_TabControl.SelectedTab Is TabPage7 AndAlso PowerStatsTab_TabControl.SelectedTab Is TabPage8 Then Load_Power_Stats()
+    End Sub
+
+    Private Function WMI_Value(ByVal wmiClass As String, ByVal wmiProperty As String) As String
+        Try
+            For Each battery As ManagementObject In New ManagementObjectSearcher("root\WMI", "SELECT " & wmiProperty & " FROM " & wmiClass).Get()
+                Return battery(wmiProperty).ToString()
+            Next
+        Catch ex As Exception
+        End Try
+        Return "Unknown"
+    End Function
+
+    Private Sub Load_Power_Stats()
+        Dim battery = Power_Status()
+        If battery.BatteryFlag = 128 Then
+            PowerStatsTab_BatteryStatus_Label.Text = "Battery Status: No battery"
+            PowerStatsTab_BatteryRemaining_Label.Text = "Battery Remaining: No battery"
+        Else
+            PowerStatsTab_BatteryStatus_Label.Text = "Battery Status: " & If((battery.BatteryFlag And 8) <> 0, "Charging", If(battery.ACLineStatus = 1, "Fully charged", "Discharging"))
+            PowerStatsTab_BatteryRemaining_Label.Text = "Battery Remaining: " & battery.BatteryLifePercent & "%" & If(battery.BatteryLifeTime < 0, "", " (" & TimeSpan.FromSeconds(battery.BatteryLifeTime).ToString() & " left)")
+        End If
+        PowerStatsTab_PowerOnline_Label.Text = "Power Online: " & If(battery.ACLineStatus = 1, "Yes", If(battery.ACLineStatus = 0, "No", "Unknown"))
+        PowerStatsTab_BatteryVoltage_Label.Text = "Battery Voltage: " & WMI_Value("BatteryStatus", "Voltage") & " mV"
+        PowerStatsTab_BatteryCapacity_Label.Text = "Battery Capacity: " & WMI_Value("BatteryFullChargedCapacity", "FullChargedCapacity") & " mWh"
+        Dim plan = Current_Power_Plan()
+        PowerStatsTab_CurrentPowerPlan_Label.Text = "Current Plan: " & plan(1)
+        PowerStatsTab_CurrentPowerPlanGuid_Label.Text = "Current Plan GUID: " & plan(0)
+        Dim uptime = TimeSpan.FromSeconds(Stopwatch.GetTimestamp() \ Stopwatch.Frequency)
+        PowerStatsTab_SystemUptime_Label.Text = "System Uptime: " & uptime.Days & " days " & uptime.ToString("hh\:mm\:ss")
+        PowerStatsTab_BootTime_Label.Text = "System Boot Time: " & DateTime.Now.Subtract(uptime).ToString("yyyy-MM-dd HH:mm:ss")
+    End Sub
+
+    Private Sub Load_Power_Logs()
+        Dim sources = {"Microsoft-Windows-Kernel-Power", "Microsoft-Windows-Power-Troubleshooter", "Microsoft-Windows-Kernel-General", "User32", "EventLog"}
+        Using systemLog As New EventLog("System")
+            PowerLogsTab_Log_Report_RichTextBox.Text = String.Join(vbLf, From entry In systemLog.Entries.Cast(Of EventLogEntry)()
+                                                                         Where sources.Contains(entry.Source)
+                                                                         Order By entry.TimeGenerated Descending
+                                                                         Select entry.TimeGenerated.ToString("yyyy-MM-dd HH:mm:ss") & "  " & entry.Source & "  Event ID " & (entry.InstanceId And &HFFFF) & "  " & entry.Message.TrimEnd(ChrW(0)))
+        End Using
+    End Sub
+
+    Private Sub System_Tray_ContextMenu_PowerStatsWidget_Click(sender As Object, e As EventArgs) Handles System_Tray_ContextMenu_PowerStatsWidget.Click
+        PowerStatsWidget.Show()
+    End Sub
+
+    Private Sub System_Tray_ContextMenu_PowerWidget_Click(sender As Object, e As EventArgs) Handles System_Tray_ContextMenu_PowerWidget.Click
+        PowerWidget.Show()
     End Sub
 End Class
