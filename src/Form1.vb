@@ -94,6 +94,10 @@ Partial Public Class Form1
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         UPA_Version_Label.Text = "Version: " & My.Application.Info.Version.ToString()
+        Settings_Start_With_Windows_CheckBox.Checked = My.Settings.StartWithWindows
+        Settings_Minimise_System_Tray_CheckBox.Checked = My.Settings.MinimiseToSystemTray
+        Settings_Display_Admin_Warning_Message_CheckBox.Checked = My.Settings.DisplayAdminMessages
+        Activate_Pro(My.Settings.ProductKey)
         Load_Processes()
         Timer1.Start()
         Updates_Timer.Start()
@@ -158,7 +162,17 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Main_Title_Bar_Panel_Minimize_Label_Click(sender As Object, e As EventArgs) Handles Main_Title_Bar_Panel_Minimize_Label.Click
-        Me.WindowState = FormWindowState.Minimized
+        If My.Settings.MinimiseToSystemTray Then
+            Me.Hide()
+        Else
+            Me.WindowState = FormWindowState.Minimized
+        End If
+    End Sub
+
+    Private Sub NotifyIcon1_DoubleClick(sender As Object, e As EventArgs) Handles NotifyIcon1.DoubleClick
+        Me.Show()
+        Me.WindowState = FormWindowState.Normal
+        Me.Activate()
     End Sub
 
     Private Sub Main_Title_Bar_Panel_Close_Label_Click(sender As Object, e As EventArgs) Handles Main_Title_Bar_Panel_Close_Label.Click, System_Tray_ContextMenu_Close.Click
@@ -236,6 +250,7 @@ Partial Public Class Form1
             MsgBox("Please enter the name or IP of the computer that you would like to perform the power task on.")
             Exit Sub
         End If
+        Offer_Admin_Restart()
         Dim task = If(RemotePowerTab_Restart_RadioButton.Checked, "/r", "/s")
         Dim seconds = RemotePowerTab_Hours_NumericUpDown.Value * 3600 + RemotePowerTab_Mins_NumericUpDown.Value * 60
         Remote_Shutdown(task & " /m \\" & RemotePowerTab_RemotePCName_TextBox.Text.Trim() & " /t " & seconds, If(task = "/r", "Restart", "Shutdown") & " sent to ")
@@ -284,6 +299,7 @@ Partial Public Class Form1
             MsgBox("Please choose in how many hours and mins the process should be terminated.")
             Exit Sub
         End If
+        Offer_Admin_Restart()
         Terminator_Process = SoftwarePowerTab_Processes_ListBox1.SelectedItem.ToString()
         Terminator_Seconds_Left = seconds
         SoftwarePowerTab_Process_Name_Label.Text = Terminator_Process
@@ -505,5 +521,58 @@ Partial Public Class Form1
 
     Private Sub System_Tray_ContextMenu_PowerWidget_Click(sender As Object, e As EventArgs) Handles System_Tray_ContextMenu_PowerWidget.Click
         PowerWidget.Show()
+    End Sub
+
+    '---------- Settings, activation and purchase ----------
+
+    Private Sub Settings_Save_Button_Click(sender As Object, e As EventArgs) Handles Settings_Save_Button.Click
+        My.Settings.StartWithWindows = Settings_Start_With_Windows_CheckBox.Checked
+        My.Settings.MinimiseToSystemTray = Settings_Minimise_System_Tray_CheckBox.Checked
+        My.Settings.DisplayAdminMessages = Settings_Display_Admin_Warning_Message_CheckBox.Checked
+        My.Settings.Save()
+        Using run = My.Computer.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
+            If My.Settings.StartWithWindows Then
+                run.SetValue("Ultimate Power Assistant", """" & Application.ExecutablePath & """")
+            Else
+                run.DeleteValue("Ultimate Power Assistant", False)
+            End If
+        End Using
+        Settings_Save_Button_Saved_Label.Visible = True
+    End Sub
+
+    'Terminating other programs and remote power tasks may need administrator rights.
+    Private Sub Offer_Admin_Restart()
+        If My.Settings.DisplayAdminMessages AndAlso Not New WindowsPrincipal(WindowsIdentity.GetCurrent()).IsInRole(WindowsBuiltInRole.Administrator) AndAlso
+            MsgBox("This task may need Ultimate Power Assistant to run as administrator. Would you like to restart UPA in admin mode?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            Process.Start(New ProcessStartInfo(Application.ExecutablePath) With {.Verb = "runas", .UseShellExecute = True})
+            NotifyIcon1.Dispose()
+            End
+        End If
+    End Sub
+
+    'A key is accepted only when it is one of the product keys that Productkeys_Lifetime_Label holds.
+    Private Function Activate_Pro(ByVal key As String) As Boolean
+        If Not Productkeys_Lifetime_Label.Text.Split({vbCr, vbLf, ",", " "}, StringSplitOptions.RemoveEmptyEntries).Contains(key) Then Return False
+        GlobalActivatePro = True
+        Ultimate_Power_Assistant_Title_Label.Text = "Ultimate Power Assistant"
+        UPA_Buy_Now_Label.Visible = False
+        Return True
+    End Function
+
+    Private Sub Settings_Tab_Activate_Button_Click(sender As Object, e As EventArgs) Handles Settings_Tab_Activate_Button.Click
+        Dim key = Settings_Tab_Activate_TextBox.Text.Trim()
+        If key = "" Then
+            MsgBox("Please paste the product key that you received in your purchase email into the box.")
+        ElseIf Activate_Pro(key) Then
+            My.Settings.ProductKey = key
+            My.Settings.Save()
+            MsgBox("Thank you! Ultimate Power Assistant has been activated.")
+        Else
+            MsgBox("This product key is not valid. Please check the key in your purchase email and try again.")
+        End If
+    End Sub
+
+    Private Sub Settings_Tab_Purchase_Button_Click(sender As Object, e As EventArgs) Handles Settings_Tab_Purchase_Button.Click, UPA_Buy_Now_Label.Click
+        Process.Start("explorer.exe", "https://vendor.example/purchase/ultimate-power-assistant/")
     End Sub
 End Class
