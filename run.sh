@@ -24,6 +24,9 @@ fi
 case "${1:-}" in
   start)
     dotnet build src -nologo -v q > build/build.log || { cat build/build.log; exit 1; }
+    python3 -m http.server 8731 --bind 127.0.0.1 --directory stubs/update-server > /dev/null 2>&1 &
+    pids+=($!)
+    sed -i 's|<value>http[^<]*</value>|<value>http://127.0.0.1:8731/</value>|' src/bin/Debug/net48/UPA.exe.config
     LD_PRELOAD="$root/build/libuser32.so" mono src/bin/Debug/net48/UPA.exe ;;
   test)
     dotnet build tests -nologo -v q > build/build.log || { cat build/build.log; exit 1; }

@@ -575,4 +575,43 @@ Partial Public Class Form1
     Private Sub Settings_Tab_Purchase_Button_Click(sender As Object, e As EventArgs) Handles Settings_Tab_Purchase_Button.Click, UPA_Buy_Now_Label.Click
         Process.Start("explorer.exe", "https://vendor.example/purchase/ultimate-power-assistant/")
     End Sub
+
+    '---------- Updates ----------
+
+    'The version file holds the newest version, then the lowest version still allowed, then the release notes.
+    Private Function Read_Update_File() As String()
+        Using client As New Net.WebClient()
+            Return client.DownloadString(My.Settings.UpdateServer & "version.txt").Split({vbCrLf, vbLf}, StringSplitOptions.None)
+        End Using
+    End Function
+
+    Private Sub Updates_Timer_Tick(sender As Object, e As EventArgs) Handles Updates_Timer.Tick
+        Updates_Timer.Stop()
+        Try
+            Dim update = Read_Update_File()
+            If New Version(update(0)) > My.Application.Info.Version AndAlso Not NewUpdateFormShown Then
+                NewUpdateForm.New_Version_Label.Text = "New Version Available: " & update(0)
+                NewUpdateForm.Needs_To_Update_Label.Text = update(1)
+                NewUpdateForm.Update_Info_RichTextBox.Text = String.Join(vbLf, update.Skip(2))
+                NewUpdateForm.Show()
+            End If
+        Catch ex As Exception
+            'An update server that cannot be reached stays silent at start.
+        End Try
+    End Sub
+
+    Private Sub Check_For_Updates_Label_Click(sender As Object, e As EventArgs) Handles Check_For_Updates_Label.Click
+        Dim update As String()
+        Try
+            update = Read_Update_File()
+        Catch ex As Exception
+            MsgBox("Could not check for updates. Please check your internet connection and try again.")
+            Exit Sub
+        End Try
+        If New Version(update(0)) > My.Application.Info.Version Then
+            UpdatingForm.Show()
+        Else
+            MsgBox("Ultimate Power Assistant is up to date.")
+        End If
+    End Sub
 End Class

@@ -62,6 +62,7 @@ Partial Class NewUpdateForm
         Me.Update_Required_Label.Name = "Update_Required_Label"
         Me.Update_Required_Label.Size = New System.Drawing.Size(472, 13)
         Me.Update_Required_Label.TabIndex = 8
+        Me.Update_Required_Label.Visible = False
         Me.Update_Required_Label.Text = "You have not updated in a while! Please update to the latest version to carry on " & _
     "using the program."
         '

@@ -6,8 +6,7 @@ Public Class NewUpdateForm
         NewUpdateFormShown = True
         Dim splitVersion = My.Application.Info.Version
         Dim UpdateRequired As String = New Version(splitVersion.Major, splitVersion.Minor, splitVersion.Build + 1, splitVersion.Revision).ToString()
-        ' This compares two strings character by character, not two Version values.
-        If Me.Needs_To_Update_Label.Text >= UpdateRequired Then
+        If New Version(Me.Needs_To_Update_Label.Text) >= New Version(UpdateRequired) Then
             ' Stored as the string "True", and both close handlers test for that exact text.
             MustUpdateUPA = "True"
             Me.Update_Required_Label.Visible = True

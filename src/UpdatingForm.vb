@@ -22,8 +22,9 @@ Public Class UpdatingForm
 
     Private Sub Update_Timer_Tick(sender As Object, e As EventArgs) Handles Update_Timer.Tick
         'Below is the code to download the latest MSI setup file from the server and save it to the local appdata folder.
-        Dim url As String = "https://downloads.valdanix.example/UPASetup.msi"
+        Dim url As String = My.Settings.UpdateServer & "UPASetup.msi"
         Dim path As String = localappdata + "\ValdaNix\Ultimate Power Assistant\UPASetup.msi"
+        System.IO.Directory.CreateDirectory(localappdata + "\ValdaNix\Ultimate Power Assistant")
         Try
             Dim client As New System.Net.WebClient()
             client.DownloadFile(url, path)
