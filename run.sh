@@ -34,7 +34,7 @@ case "${1:-}" in
     export HOME="$(mktemp -d)"
     status=0
     LD_PRELOAD="$root/build/libuser32.so" mono "$runner" tests/bin/Debug/net48/UPA.Tests.dll -parallel none -noshadow > build/tests.log 2>&1 || status=$?
-    grep -E "\[FAIL\]|^ +(Assert|Expected|Actual|at |Xunit)|Total:" build/tests.log | head -80 || true
+    grep -A4 "\[FAIL\]" build/tests.log | grep -v "^ *at \|Stack Trace" | head -60 || true
     grep -oE "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+" build/tests.log | tail -1 |
       awk -F'[:,] ' '{ print "xunit: " $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed, " $8 " skipped" }'
     exit $status ;;
