@@ -31,7 +31,8 @@ case "${1:-}" in
   test)
     dotnet build tests -nologo -v q > build/build.log || { cat build/build.log; exit 1; }
     runner="$(dotnet nuget locals global-packages -l | sed 's/^[^:]*: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
-    export HOME="$(mktemp -d)"
+    export HOME="$(mktemp -d)" UPA_STUB_LOG="$root/build/tests-stub.log"
+    rm -f "$UPA_STUB_LOG" build/powercfg-scheme
     status=0
     LD_PRELOAD="$root/build/libuser32.so" mono "$runner" tests/bin/Debug/net48/UPA.Tests.dll -parallel none -noshadow > build/tests.log 2>&1 || status=$?
     grep -A4 "\[FAIL\]" build/tests.log | grep -v "^ *at \|Stack Trace" | head -60 || true

@@ -82,6 +82,7 @@ Partial Public Class Form1
 
     Dim Power_Plans As New Dictionary(Of String, String) From {{"Balanced", "381b4222-f694-41f0-9685-ff5bb260df2e"}, {"High Performance", "8c5e7fda-e8bf-4a96-9a85-a6e23a8c635c"}, {"Power Saver", "a1841308-3541-4fab-bc81-f71556f20b4a"}}
     Dim Battery_Percent As Integer
+    Dim Plan_Before_Processes As String = ""
     Dim AutoPower_Task As String = ""
     Dim AutoPower_Seconds_Left As Integer
 
@@ -420,15 +421,15 @@ Partial Public Class Form1
         ChangePowerPlanTab_Current_Power_Plan_Label.Text = "Current Power Plan: " & Current_Power_Plan()(1)
     End Sub
 
-    Private Sub Set_Power_Plan(ByVal plan As String)
-        If Current_Power_Plan()(0) <> Power_Plans(plan) Then
-            Process.Start(New ProcessStartInfo("powercfg.exe", "/setactive " & Power_Plans(plan)) With {.UseShellExecute = False, .CreateNoWindow = True}).WaitForExit()
+    Private Sub Set_Power_Plan(ByVal guid As String)
+        If Current_Power_Plan()(0) <> guid Then
+            Process.Start(New ProcessStartInfo("powercfg.exe", "/setactive " & guid) With {.UseShellExecute = False, .CreateNoWindow = True}).WaitForExit()
         End If
         Show_Current_Power_Plan()
     End Sub
 
     Private Sub System_Tray_ContextMenu_Plan_Click(sender As Object, e As EventArgs) Handles System_Tray_ContextMenu_Plan_Balanced.Click, System_Tray_ContextMenu_Plan_HighPerformance.Click, System_Tray_ContextMenu_Plan_PowerSaver.Click
-        Set_Power_Plan(CType(sender, ToolStripItem).Text)
+        Set_Power_Plan(Power_Plans(CType(sender, ToolStripItem).Text))
     End Sub
 
     Private Sub ChangePowerPlanTab_Processes_Add_Button_Click(sender As Object, e As EventArgs) Handles ChangePowerPlanTab_Processes_Add_Button.Click
@@ -456,15 +457,19 @@ Partial Public Class Form1
         ChangePowerPlanTab_Timer.Enabled = ChangePowerPlanTab_Enable_CheckBox1.Checked Or ChangePowerPlanTab_Enable_CheckBox2.Checked
     End Sub
 
-    'When both rules apply, the battery's plan wins.
+    'The plan switches back once the listed processes finish. When both rules apply, the battery's plan wins.
     Private Sub ChangePowerPlanTab_Timer_Tick(sender As Object, e As EventArgs) Handles ChangePowerPlanTab_Timer.Tick
         Dim plan As String = Nothing
         If ChangePowerPlanTab_Enable_CheckBox1.Checked AndAlso ChangePowerPlanTab_Processes_ListBox1.Items.Cast(Of String)().Any(Function(name) Process.GetProcessesByName(name).Length > 0) Then
-            plan = ChangePowerPlanTab_Processes_Power_Plan_ComboBox.Text
+            If Plan_Before_Processes = "" Then Plan_Before_Processes = Current_Power_Plan()(0)
+            plan = Power_Plans(ChangePowerPlanTab_Processes_Power_Plan_ComboBox.Text)
+        ElseIf Plan_Before_Processes <> "" Then
+            plan = Plan_Before_Processes
+            Plan_Before_Processes = ""
         End If
         Dim battery = Power_Status()
         If ChangePowerPlanTab_Enable_CheckBox2.Checked AndAlso battery.BatteryFlag <> 128 AndAlso battery.BatteryLifePercent < Battery_Percent Then
-            plan = ChangePowerPlanTab_Power_Plan_ComboBox.Text
+            plan = Power_Plans(ChangePowerPlanTab_Power_Plan_ComboBox.Text)
         End If
         If plan IsNot Nothing Then Set_Power_Plan(plan)
     End Sub
@@ -475,10 +480,10 @@ Partial Public Class Form1
         If Main_TabControl.SelectedTab Is TabPage7 AndAlso PowerStatsTab_TabControl.SelectedTab Is TabPage8 Then Load_Power_Stats()
     End Sub
 
-    Private Function WMI_Value(ByVal wmiClass As String, ByVal wmiProperty As String) As String
+    Private Function WMI_Value(ByVal wmiClass As String, ByVal wmiProperty As String, ByVal unit As String) As String
         Try
             For Each battery As ManagementObject In New ManagementObjectSearcher("root\WMI", "SELECT " & wmiProperty & " FROM " & wmiClass).Get()
-                Return battery(wmiProperty).ToString()
+                Return battery(wmiProperty).ToString() & unit
             Next
         Catch ex As Exception
         End Try
@@ -495,8 +500,8 @@ Partial Public Class Form1
             PowerStatsTab_BatteryRemaining_Label.Text = "Battery Remaining: " & battery.BatteryLifePercent & "%" & If(battery.BatteryLifeTime < 0, "", " (" & TimeSpan.FromSeconds(battery.BatteryLifeTime).ToString() & " left)")
         End If
         PowerStatsTab_PowerOnline_Label.Text = "Power Online: " & If(battery.ACLineStatus = 1, "Yes", If(battery.ACLineStatus = 0, "No", "Unknown"))
-        PowerStatsTab_BatteryVoltage_Label.Text = "Battery Voltage: " & WMI_Value("BatteryStatus", "Voltage") & " mV"
-        PowerStatsTab_BatteryCapacity_Label.Text = "Battery Capacity: " & WMI_Value("BatteryFullChargedCapacity", "FullChargedCapacity") & " mWh"
+        PowerStatsTab_BatteryVoltage_Label.Text = "Battery Voltage: " & WMI_Value("BatteryStatus", "Voltage", " mV")
+        PowerStatsTab_BatteryCapacity_Label.Text = "Battery Capacity: " & WMI_Value("BatteryFullChargedCapacity", "FullChargedCapacity", " mWh")
         Dim plan = Current_Power_Plan()
         PowerStatsTab_CurrentPowerPlan_Label.Text = "Current Plan: " & plan(1)
         PowerStatsTab_CurrentPowerPlanGuid_Label.Text = "Current Plan GUID: " & plan(0)

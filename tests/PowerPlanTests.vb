@@ -54,7 +54,7 @@ Public Class PowerPlanTests
     End Sub
 
     <Fact>
-    Sub A_Listed_Process_Switches_To_Its_Plan()
+    Sub A_Listed_Process_Switches_To_Its_Plan_Until_It_Finishes()
         Using form = NewForm1()
             form.System_Tray_ContextMenu_Plan_Balanced.PerformClick()
             Raise(form.Main_Menu_PowerPlanChanger_Label, "Click")
@@ -73,9 +73,13 @@ Public Class PowerPlanTests
             Raise(form.ChangePowerPlanTab_Timer, "Tick")
             Using game = New TerminatorTests().StartProgram("upagame")
                 Raise(form.ChangePowerPlanTab_Timer, "Tick")
+                Raise(form.ChangePowerPlanTab_Timer, "Tick")
                 game.Kill()
+                game.WaitForExit()
             End Using
-            Assert.Equal({HighPerformance}, LoggedSince(mark).Where(Function(line) line.Contains("/setactive")))
+            Raise(form.ChangePowerPlanTab_Timer, "Tick")
+            Raise(form.ChangePowerPlanTab_Timer, "Tick")
+            Assert.Equal({HighPerformance, Balanced}, LoggedSince(mark).Where(Function(line) line.Contains("/setactive")))
         End Using
     End Sub
 

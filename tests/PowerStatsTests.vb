@@ -8,7 +8,7 @@ Public Class PowerStatsTests
             Assert.Equal("Battery Status: Charging", form.PowerStatsTab_BatteryStatus_Label.Text)
             Assert.Equal("Battery Remaining: 57%", form.PowerStatsTab_BatteryRemaining_Label.Text)
             Assert.Equal("Power Online: Yes", form.PowerStatsTab_PowerOnline_Label.Text)
-            Assert.Equal("Battery Voltage: Unknown mV", form.PowerStatsTab_BatteryVoltage_Label.Text)
+            Assert.Equal("Battery Voltage: Unknown", form.PowerStatsTab_BatteryVoltage_Label.Text)
             Assert.Equal("Current Plan: High performance", form.PowerStatsTab_CurrentPowerPlan_Label.Text)
             Assert.Equal("Current Plan GUID: 8c5e7fda-e8bf-4a96-9a85-a6e23a8c635c", form.PowerStatsTab_CurrentPowerPlanGuid_Label.Text)
             Dim uptime = TimeSpan.FromSeconds(Double.Parse(IO.File.ReadAllText("/proc/uptime").Split(" "c)(0), Globalization.CultureInfo.InvariantCulture))
