@@ -80,18 +80,17 @@ Partial Public Class Form1
         Return status
     End Function
 
-    Dim Power_Plans As New Dictionary(Of String, String) From {{"Balanced", "381b4222-f694-41f0-9685-ff5bb260df2e"}, {"High Performance", "8c5e7fda-e8bf-4a96-9a85-a6e23a8c635c"}, {"Power Saver", "a1841308-3541-4fab-bc81-f71556f20b4a"}}
-    Dim Battery_Percent As Integer
-    Dim Plan_Before_Processes As String = ""
     Dim AutoPower_Task As String = ""
     Dim AutoPower_Seconds_Left As Integer
-
     Dim Terminator_Process As String = ""
     Dim Terminator_Seconds_Left As Integer
     Dim Downloads_Bytes_Received As Long
     Dim Downloads_Downloading As Boolean
     Const Downloads_Threshold As Long = 100 * 1024 'bytes a second
     Dim Downloads_Programs As New Dictionary(Of String, String) From {{"Edge", "msedge"}, {"Firefox", "firefox"}, {"Chrome", "chrome"}, {"Brave", "brave"}, {"Steam", "steam"}, {"Epic Games Launcher", "EpicGamesLauncher"}, {"EA App", "EADesktop"}}
+    Dim Power_Plans As New Dictionary(Of String, String) From {{"Balanced", "381b4222-f694-41f0-9685-ff5bb260df2e"}, {"High Performance", "8c5e7fda-e8bf-4a96-9a85-a6e23a8c635c"}, {"Power Saver", "a1841308-3541-4fab-bc81-f71556f20b4a"}}
+    Dim Battery_Percent As Integer
+    Dim Plan_Before_Processes As String = ""
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         UPA_Version_Label.Text = "Version: " & My.Application.Info.Version.ToString()
