@@ -90,6 +90,7 @@ Partial Public Class Form1
     Dim Downloads_Programs As New Dictionary(Of String, String) From {{"Edge", "msedge"}, {"Firefox", "firefox"}, {"Chrome", "chrome"}, {"Brave", "brave"}, {"Steam", "steam"}, {"Epic Games Launcher", "EpicGamesLauncher"}, {"EA App", "EADesktop"}}
     Dim Power_Plans As New Dictionary(Of String, String) From {{"Balanced", "381b4222-f694-41f0-9685-ff5bb260df2e"}, {"High Performance", "8c5e7fda-e8bf-4a96-9a85-a6e23a8c635c"}, {"Power Saver", "a1841308-3541-4fab-bc81-f71556f20b4a"}}
     Dim Battery_Percent As Integer
+    Dim Processes_Plan, Battery_Plan As String 'the plans that Apply accepted; Nothing for a rule that is off
     Dim Plan_Before_Processes As String = ""
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -278,8 +279,17 @@ Partial Public Class Form1
         SoftwarePowerTab_Processes_ListBox1.Items.Clear()
         SoftwarePowerTab_Processes_ListBox1.Items.AddRange((From running In Process.GetProcesses()
                                                             Where Not (SoftwarePowerTab_Hide_Processes_CheckBox.Checked AndAlso Is_Windows_Process(running))
-                                                            Select Name = running.ProcessName Distinct Order By Name).ToArray())
+                                                            Select Name = Process_Name(running) Where Name IsNot Nothing Distinct Order By Name).ToArray())
     End Sub
+
+    'Nothing for a process that has exited since the list was taken.
+    Private Function Process_Name(ByVal running As Process) As String
+        Try
+            Return running.ProcessName
+        Catch ex As InvalidOperationException
+            Return Nothing
+        End Try
+    End Function
 
     'A Windows process is one that runs from the Windows folder, or whose file Windows will not show UPA.
     Private Function Is_Windows_Process(ByVal running As Process) As Boolean
@@ -445,7 +455,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ChangePowerPlanTab_Apply_Button_Click(sender As Object, e As EventArgs) Handles ChangePowerPlanTab_Apply_Button.Click
-        If Not Integer.TryParse(ChangePowerPlanTab_Battery_Percent_TextBox.Text, Battery_Percent) OrElse Battery_Percent < 1 OrElse Battery_Percent > 100 Then
+        Dim percent As Integer
+        If Not Integer.TryParse(ChangePowerPlanTab_Battery_Percent_TextBox.Text, percent) OrElse percent < 1 OrElse percent > 100 Then
             MsgBox("Please enter a battery percent from 1 to 100.")
             Exit Sub
         ElseIf (ChangePowerPlanTab_Enable_CheckBox1.Checked AndAlso Not Power_Plans.ContainsKey(ChangePowerPlanTab_Processes_Power_Plan_ComboBox.Text)) OrElse
@@ -453,22 +464,25 @@ Partial Public Class Form1
             MsgBox("Please choose the power plan to change to.")
             Exit Sub
         End If
+        Battery_Percent = percent
+        Processes_Plan = If(ChangePowerPlanTab_Enable_CheckBox1.Checked, Power_Plans(ChangePowerPlanTab_Processes_Power_Plan_ComboBox.Text), Nothing)
+        Battery_Plan = If(ChangePowerPlanTab_Enable_CheckBox2.Checked, Power_Plans(ChangePowerPlanTab_Power_Plan_ComboBox.Text), Nothing)
         ChangePowerPlanTab_Timer.Enabled = ChangePowerPlanTab_Enable_CheckBox1.Checked Or ChangePowerPlanTab_Enable_CheckBox2.Checked
     End Sub
 
     'The plan switches back once the listed processes finish. When both rules apply, the battery's plan wins.
     Private Sub ChangePowerPlanTab_Timer_Tick(sender As Object, e As EventArgs) Handles ChangePowerPlanTab_Timer.Tick
         Dim plan As String = Nothing
-        If ChangePowerPlanTab_Enable_CheckBox1.Checked AndAlso ChangePowerPlanTab_Processes_ListBox1.Items.Cast(Of String)().Any(Function(name) Process.GetProcessesByName(name).Length > 0) Then
+        If Processes_Plan IsNot Nothing AndAlso ChangePowerPlanTab_Processes_ListBox1.Items.Cast(Of String)().Any(Function(name) Process.GetProcessesByName(name).Length > 0) Then
             If Plan_Before_Processes = "" Then Plan_Before_Processes = Current_Power_Plan()(0)
-            plan = Power_Plans(ChangePowerPlanTab_Processes_Power_Plan_ComboBox.Text)
+            plan = Processes_Plan
         ElseIf Plan_Before_Processes <> "" Then
             plan = Plan_Before_Processes
             Plan_Before_Processes = ""
         End If
         Dim battery = Power_Status()
-        If ChangePowerPlanTab_Enable_CheckBox2.Checked AndAlso battery.BatteryFlag <> 128 AndAlso battery.BatteryLifePercent < Battery_Percent Then
-            plan = Power_Plans(ChangePowerPlanTab_Power_Plan_ComboBox.Text)
+        If Battery_Plan IsNot Nothing AndAlso battery.BatteryFlag <> 128 AndAlso battery.BatteryLifePercent < Battery_Percent Then
+            plan = Battery_Plan
         End If
         If plan IsNot Nothing Then Set_Power_Plan(plan)
     End Sub

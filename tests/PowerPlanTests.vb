@@ -54,6 +54,28 @@ Public Class PowerPlanTests
     End Sub
 
     <Fact>
+    Sub The_Timer_Acts_On_What_Apply_Accepted_Until_The_Next_Apply()
+        Using form = NewForm1()
+            form.System_Tray_ContextMenu_Plan_Balanced.PerformClick()
+            Raise(form.Main_Menu_PowerPlanChanger_Label, "Click")
+            form.ChangePowerPlanTab_Processes_TextBox1.Text = "upagame"
+            form.ChangePowerPlanTab_Processes_Add_Button.PerformClick()
+            form.ChangePowerPlanTab_Processes_Power_Plan_ComboBox.Text = "High Performance"
+            form.ChangePowerPlanTab_Enable_CheckBox1.Checked = True
+            form.ChangePowerPlanTab_Apply_Button.PerformClick()
+            SetBattery("80 0")
+            form.ChangePowerPlanTab_Enable_CheckBox2.Checked = True
+            Dim mark = LogMark()
+            Raise(form.ChangePowerPlanTab_Timer, "Tick")
+            form.ChangePowerPlanTab_Power_Plan_ComboBox.Text = "Power Saver"
+            form.ChangePowerPlanTab_Apply_Button.PerformClick()
+            Raise(form.ChangePowerPlanTab_Timer, "Tick")
+            Assert.Equal({PowerSaver}, LoggedSince(mark).Where(Function(line) line.Contains("/setactive")))
+            SetBattery(Nothing)
+        End Using
+    End Sub
+
+    <Fact>
     Sub A_Listed_Process_Switches_To_Its_Plan_Until_It_Finishes()
         Using form = NewForm1()
             form.System_Tray_ContextMenu_Plan_Balanced.PerformClick()
