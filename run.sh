@@ -38,6 +38,7 @@ case "${1:-}" in
     grep -A4 "\[FAIL\]" build/tests.log | grep -v "^ *at \|Stack Trace" | head -60 || true
     grep -oE "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+" build/tests.log | tail -1 |
       awk -F'[:,] ' '{ print "xunit: " $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed, " $8 " skipped" }'
+    grep -q "Total: " build/tests.log || { echo "xunit: the run ended before its summary (build/tests.log)"; status=1; }
     exit $status ;;
   *)
     echo "usage: ./run.sh start | test" >&2

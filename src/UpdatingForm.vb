@@ -30,6 +30,7 @@ Public Class UpdatingForm
             client.DownloadFile(url, path)
         Catch ex As Exception
             Update_Message_Label.Text = "The update encountered an error! Wait a moment to allow the update to run again. If you see this error message again then please download the latest update manually from our website. Please contact our support email for further assistance if neeeded. ERROR CODE: 01"
+            Exit Sub
         End Try
 
         'Below is the code to run the new UPA installer MSI file silently while the application is closed and it will automatically reopen the main UPA application.

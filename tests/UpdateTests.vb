@@ -94,7 +94,13 @@ Public Class UpdateTests
             Assert.Empty(Application.OpenForms.OfType(Of UpdatingForm)())
             Publish(New Version(Own.Major, Own.Minor + 1, 0, 0).ToString(), Own.ToString())
             Raise(form.Check_For_Updates_Label, "Click")
-            Assert.Single(Application.OpenForms.OfType(Of UpdatingForm)())
+            Dim updating = Application.OpenForms.OfType(Of UpdatingForm)().Single()
+            'The server holds no UPASetup.msi, so the download fails: the error stays shown and no installer runs.
+            Dim mark = LogMark()
+            Raise(updating.Update_Timer, "Tick")
+            Assert.Contains("ERROR CODE: 01", updating.Update_Message_Label.Text)
+            Assert.True(updating.Visible)
+            Assert.Empty(LoggedSince(mark))
         End Using
     End Sub
 End Class
