@@ -4,9 +4,9 @@ Public Class NewUpdateForm
 
     Private Sub NewUpdateForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         NewUpdateFormShown = True
-        Dim splitVersion = My.Application.Info.Version
-        Dim UpdateRequired As String = New Version(splitVersion.Major, splitVersion.Minor, splitVersion.Build + 1, splitVersion.Revision).ToString()
-        If New Version(Me.Needs_To_Update_Label.Text) >= New Version(UpdateRequired) Then
+        Dim currentVersion = My.Application.Info.Version
+        Dim UpdateRequired As New Version(currentVersion.Major, currentVersion.Minor, currentVersion.Build + 1, currentVersion.Revision)
+        If New Version(Me.Needs_To_Update_Label.Text) >= UpdateRequired Then
             ' Stored as the string "True", and both close handlers test for that exact text.
             MustUpdateUPA = "True"
             Me.Update_Required_Label.Visible = True

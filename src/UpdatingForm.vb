@@ -42,10 +42,7 @@ Public Class UpdatingForm
         startinfo.RedirectStandardOutput = True
         startinfo.UseShellExecute = False
         startinfo.CreateNoWindow = True
-        Dim process1 As New Process With {
-            .StartInfo = startinfo
-        }
-        Call process1.Start()
+        Process.Start(startinfo)
         Update_Timer.Stop()
         Form1.NotifyIcon1.Dispose()
         End
@@ -66,21 +63,18 @@ Public Class UpdatingForm
         startinfo.RedirectStandardOutput = True
         startinfo.UseShellExecute = False
         startinfo.CreateNoWindow = True
-        Dim process1 As New Process With {
-            .StartInfo = startinfo
-        }
-        Call process1.Start()
+        Process.Start(startinfo)
         Update_Timer.Stop()
         Form1.NotifyIcon1.Dispose()
         End
     End Sub
 
     'This allows the user to be able to move the window freely by clicking and dragging which is especially useful since the window has no header.
-    Private Sub NewUpdateForm_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
+    Private Sub UpdatingForm_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
         startPoint = e.Location
     End Sub
 
-    Private Sub NewUpdateForm_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
+    Private Sub UpdatingForm_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
         If e.Button = MouseButtons.Left Then
             Location = New Point(Me.Left + (e.X - startPoint.X), Me.Top + (e.Y - startPoint.Y))
         End If
