@@ -28,6 +28,7 @@ Public Class NewUpdateForm
         ' End stops the whole program at once, so a required update cannot be dismissed.
         If MustUpdateUPA = "True" Then
             MsgBox("You have not updated in a while you need to update to the latest version to carry on using Ultimate Power Assistant.")
+            Form1.NotifyIcon1.Dispose()
             End
         End If
         Me.Close()
@@ -35,6 +36,7 @@ Public Class NewUpdateForm
     Private Sub Close_Form_Label_Click(sender As Object, e As EventArgs) Handles Close_Form_Label.Click
         If MustUpdateUPA = "True" Then
             MsgBox("You have not updated in a while you need to update to the latest version to carry on using Ultimate Power Assistant.")
+            Form1.NotifyIcon1.Dispose()
             End
         End If
         Me.Close()
